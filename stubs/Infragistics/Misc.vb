@@ -23,11 +23,6 @@ Namespace Infragistics.Win.Misc
             End Set
         End Property
 
-        Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
-            MyBase.OnEnabledChanged(e)
-            Invalidate()
-        End Sub
-
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim image As Image = If(Enabled, appearanceValue.ImageBackground, appearanceValue.ImageBackgroundDisabled)
